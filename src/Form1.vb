@@ -1,0 +1,418 @@
+Public Class Form1
+    ''' <summary>
+    ''' Score shown in Label1 (SteelBlue). It starts at 0 to match the label's designer text "0".
+    ''' The label is written from this field, and this form never reads the label back.
+    ''' </summary>
+    Dim a As Integer
+    ''' <summary>
+    ''' Tile rows set the point value. The top row opens panels that award 1, the middle row 2 and
+    ''' the bottom row 3, matching the leading number in each tile's image name. Columns are
+    ''' categories. Hiding the tile lets each question be opened once, since nothing in this form
+    ''' shows it again.
+    ''' </summary>
+    Private Sub PictureBox7_Click(sender As Object, e As EventArgs) Handles PictureBox7.Click
+        ' Panels 2 to 13 come before Panel1 in the form's Controls order, so a shown question
+        ' panel sits in front of the tile grid and covers it.
+        Panel2.Visible = True
+        PictureBox7.Visible = False
+    End Sub
+
+    Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
+        Panel3.Visible = True
+        PictureBox6.Visible = False
+    End Sub
+
+    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
+        Panel4.Visible = True
+        PictureBox5.Visible = False
+    End Sub
+
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        Panel5.Visible = True
+        PictureBox2.Visible = False
+    End Sub
+
+    Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
+        Panel6.Visible = True
+        PictureBox3.Visible = False
+    End Sub
+
+    Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
+        Panel7.Visible = True
+        PictureBox4.Visible = False
+    End Sub
+
+    Private Sub PictureBox10_Click(sender As Object, e As EventArgs) Handles PictureBox10.Click
+        Panel8.Visible = True
+        PictureBox10.Visible = False
+    End Sub
+
+    Private Sub PictureBox9_Click(sender As Object, e As EventArgs) Handles PictureBox9.Click
+        Panel9.Visible = True
+        PictureBox9.Visible = False
+    End Sub
+
+    Private Sub PictureBox8_Click(sender As Object, e As EventArgs) Handles PictureBox8.Click
+        Panel10.Visible = True
+        PictureBox8.Visible = False
+    End Sub
+
+    Private Sub PictureBox13_Click(sender As Object, e As EventArgs) Handles PictureBox13.Click
+        Panel11.Visible = True
+        PictureBox13.Visible = False
+    End Sub
+
+    Private Sub PictureBox12_Click(sender As Object, e As EventArgs) Handles PictureBox12.Click
+        Panel12.Visible = True
+        PictureBox12.Visible = False
+    End Sub
+
+    Private Sub PictureBox11_Click(sender As Object, e As EventArgs) Handles PictureBox11.Click
+        Panel13.Visible = True
+        PictureBox11.Visible = False
+    End Sub
+    ''' <summary>
+    ''' Score shown in Label3 (Yellow), kept the same way as a.
+    ''' </summary>
+    Dim b As Integer
+    ''' <summary>
+    ''' Each question panel lays out its four team buttons the same way. Top-left adds to a
+    ''' (Label1), top-right to b (Label3), bottom-right to c (Label4) and bottom-left to d (Label5).
+    ''' Keep that mapping when copying a handler, because a given position always uses the same team
+    ''' image in every panel.
+    ''' </summary>
+    Private Sub PictureBox14_Click(sender As Object, e As EventArgs) Handles PictureBox14.Click
+        ' Awarding points is the only step in this form that hides a question panel, so an opened
+        ' question stays on screen until some team is given points. If every tile went to one
+        ' team, its score would top out at 4 × (1 + 2 + 3) = 24.
+        a = a + 1
+        Label1.Text = a
+        Panel2.Visible = False
+    End Sub
+
+    Private Sub PictureBox15_Click(sender As Object, e As EventArgs) Handles PictureBox15.Click
+        b = b + 1
+        Label3.Text = b
+        Panel2.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Score shown in Label4 (ForestGreen), kept the same way as a.
+    ''' </summary>
+    Dim c As Integer
+    Private Sub PictureBox16_Click(sender As Object, e As EventArgs) Handles PictureBox16.Click
+        c = c + 1
+        Label4.Text = c
+        Panel2.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Score shown in Label5 (Red), kept the same way as a.
+    ''' </summary>
+    Dim d As Integer
+    Private Sub PictureBox17_Click(sender As Object, e As EventArgs) Handles PictureBox17.Click
+        d = d + 1
+        Label5.Text = d
+        Panel2.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Middle-row questions use the same team mapping as the top row and award 2 points each.
+    ''' </summary>
+    Private Sub PictureBox21_Click(sender As Object, e As EventArgs) Handles PictureBox21.Click
+        a = a + 2
+        Label1.Text = a
+        Panel3.Visible = False
+    End Sub
+
+    Private Sub PictureBox20_Click(sender As Object, e As EventArgs) Handles PictureBox20.Click
+        b = b + 2
+        Label3.Text = b
+        Panel3.Visible = False
+    End Sub
+
+    Private Sub PictureBox18_Click(sender As Object, e As EventArgs) Handles PictureBox18.Click
+        c = c + 2
+        Label4.Text = c
+        Panel3.Visible = False
+    End Sub
+
+    Private Sub PictureBox19_Click(sender As Object, e As EventArgs) Handles PictureBox19.Click
+        d = d + 2
+        Label5.Text = d
+        Panel3.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Bottom-row questions use the same team mapping and award 3 points each.
+    ''' </summary>
+    Private Sub PictureBox25_Click(sender As Object, e As EventArgs) Handles PictureBox25.Click
+        a = a + 3
+        Label1.Text = a
+        Panel4.Visible = False
+    End Sub
+
+    Private Sub PictureBox24_Click(sender As Object, e As EventArgs) Handles PictureBox24.Click
+        b = b + 3
+        Label3.Text = b
+        Panel4.Visible = False
+    End Sub
+
+    Private Sub PictureBox22_Click(sender As Object, e As EventArgs) Handles PictureBox22.Click
+        c = c + 3
+        Label4.Text = c
+        Panel4.Visible = False
+    End Sub
+
+    Private Sub PictureBox23_Click(sender As Object, e As EventArgs) Handles PictureBox23.Click
+        d = d + 3
+        Label5.Text = d
+        Panel4.Visible = False
+    End Sub
+
+    Private Sub PictureBox29_Click(sender As Object, e As EventArgs) Handles PictureBox29.Click
+        a = a + 1
+        Label1.Text = a
+        Panel5.Visible = False
+    End Sub
+
+    Private Sub PictureBox28_Click(sender As Object, e As EventArgs) Handles PictureBox28.Click
+        b = b + 1
+        Label3.Text = b
+        Panel5.Visible = False
+    End Sub
+
+    Private Sub PictureBox26_Click(sender As Object, e As EventArgs) Handles PictureBox26.Click
+        c = c + 1
+        Label4.Text = c
+        Panel5.Visible = False
+    End Sub
+
+    Private Sub PictureBox27_Click(sender As Object, e As EventArgs) Handles PictureBox27.Click
+        d = d + 1
+        Label5.Text = d
+        Panel5.Visible = False
+    End Sub
+
+    Private Sub PictureBox33_Click(sender As Object, e As EventArgs) Handles PictureBox33.Click
+        a = a + 2
+        Label1.Text = a
+        Panel6.Visible = False
+    End Sub
+
+    Private Sub PictureBox32_Click(sender As Object, e As EventArgs) Handles PictureBox32.Click
+        b = b + 2
+        Label3.Text = b
+        Panel6.Visible = False
+    End Sub
+
+    Private Sub PictureBox30_Click(sender As Object, e As EventArgs) Handles PictureBox30.Click
+        c = c + 2
+        Label4.Text = c
+        Panel6.Visible = False
+    End Sub
+
+    Private Sub PictureBox31_Click(sender As Object, e As EventArgs) Handles PictureBox31.Click
+        d = d + 2
+        Label5.Text = d
+        Panel6.Visible = False
+    End Sub
+
+    Private Sub PictureBox37_Click(sender As Object, e As EventArgs) Handles PictureBox37.Click
+        a = a + 3
+        Label1.Text = a
+        Panel7.Visible = False
+    End Sub
+
+    Private Sub PictureBox36_Click(sender As Object, e As EventArgs) Handles PictureBox36.Click
+        b = b + 3
+        Label3.Text = b
+        Panel7.Visible = False
+    End Sub
+
+    Private Sub PictureBox34_Click(sender As Object, e As EventArgs) Handles PictureBox34.Click
+        c = c + 3
+        Label4.Text = c
+        Panel7.Visible = False
+    End Sub
+
+    Private Sub PictureBox35_Click(sender As Object, e As EventArgs) Handles PictureBox35.Click
+        d = d + 3
+        Label5.Text = d
+        Panel7.Visible = False
+    End Sub
+
+    Private Sub PictureBox41_Click(sender As Object, e As EventArgs) Handles PictureBox41.Click
+        a = a + 1
+        Label1.Text = a
+        Panel8.Visible = False
+    End Sub
+
+    Private Sub PictureBox40_Click(sender As Object, e As EventArgs) Handles PictureBox40.Click
+        b = b + 1
+        Label3.Text = b
+        Panel8.Visible = False
+    End Sub
+
+    Private Sub PictureBox38_Click(sender As Object, e As EventArgs) Handles PictureBox38.Click
+        c = c + 1
+        Label4.Text = c
+        Panel8.Visible = False
+    End Sub
+
+    Private Sub PictureBox39_Click(sender As Object, e As EventArgs) Handles PictureBox39.Click
+        d = d + 1
+        Label5.Text = d
+        Panel8.Visible = False
+    End Sub
+
+    Private Sub PictureBox45_Click(sender As Object, e As EventArgs) Handles PictureBox45.Click
+        a = a + 2
+        Label1.Text = a
+        Panel9.Visible = False
+    End Sub
+
+    Private Sub PictureBox44_Click(sender As Object, e As EventArgs) Handles PictureBox44.Click
+        b = b + 2
+        Label3.Text = b
+        Panel9.Visible = False
+    End Sub
+
+    Private Sub PictureBox42_Click(sender As Object, e As EventArgs) Handles PictureBox42.Click
+        c = c + 2
+        Label4.Text = c
+        Panel9.Visible = False
+    End Sub
+
+    Private Sub PictureBox43_Click(sender As Object, e As EventArgs) Handles PictureBox43.Click
+        d = d + 2
+        Label5.Text = d
+        Panel9.Visible = False
+    End Sub
+
+    Private Sub PictureBox49_Click(sender As Object, e As EventArgs) Handles PictureBox49.Click
+        a = a + 3
+        Label1.Text = a
+        Panel10.Visible = False
+    End Sub
+
+    Private Sub PictureBox48_Click(sender As Object, e As EventArgs) Handles PictureBox48.Click
+        b = b + 3
+        Label3.Text = b
+        Panel10.Visible = False
+    End Sub
+
+    Private Sub PictureBox46_Click(sender As Object, e As EventArgs) Handles PictureBox46.Click
+        c = c + 3
+        Label4.Text = c
+        Panel10.Visible = False
+    End Sub
+
+    Private Sub PictureBox47_Click(sender As Object, e As EventArgs) Handles PictureBox47.Click
+        d = d + 3
+        Label5.Text = d
+        Panel10.Visible = False
+    End Sub
+
+    Private Sub PictureBox53_Click(sender As Object, e As EventArgs) Handles PictureBox53.Click
+        a = a + 1
+        Label1.Text = a
+        Panel11.Visible = False
+    End Sub
+
+    Private Sub PictureBox52_Click(sender As Object, e As EventArgs) Handles PictureBox52.Click
+        b = b + 1
+        Label3.Text = b
+        Panel11.Visible = False
+    End Sub
+
+    Private Sub PictureBox50_Click(sender As Object, e As EventArgs) Handles PictureBox50.Click
+        c = c + 1
+        Label4.Text = c
+        Panel11.Visible = False
+    End Sub
+
+    Private Sub PictureBox51_Click(sender As Object, e As EventArgs) Handles PictureBox51.Click
+        d = d + 1
+        Label5.Text = d
+        Panel11.Visible = False
+    End Sub
+
+    Private Sub PictureBox57_Click(sender As Object, e As EventArgs) Handles PictureBox57.Click
+        a = a + 2
+        Label1.Text = a
+        Panel12.Visible = False
+    End Sub
+
+    Private Sub PictureBox56_Click(sender As Object, e As EventArgs) Handles PictureBox56.Click
+        b = b + 2
+        Label3.Text = b
+        Panel12.Visible = False
+    End Sub
+
+    Private Sub PictureBox54_Click(sender As Object, e As EventArgs) Handles PictureBox54.Click
+        c = c + 2
+        Label4.Text = c
+        Panel12.Visible = False
+    End Sub
+
+    Private Sub PictureBox55_Click(sender As Object, e As EventArgs) Handles PictureBox55.Click
+        d = d + 2
+        Label5.Text = d
+        Panel12.Visible = False
+    End Sub
+
+    Private Sub PictureBox61_Click(sender As Object, e As EventArgs) Handles PictureBox61.Click
+        a = a + 3
+        Label1.Text = a
+        Panel13.Visible = False
+    End Sub
+
+    Private Sub PictureBox60_Click(sender As Object, e As EventArgs) Handles PictureBox60.Click
+        b = b + 3
+        Label3.Text = b
+        Panel13.Visible = False
+    End Sub
+
+    Private Sub PictureBox58_Click(sender As Object, e As EventArgs) Handles PictureBox58.Click
+        c = c + 3
+        Label4.Text = c
+        Panel13.Visible = False
+    End Sub
+
+    Private Sub PictureBox59_Click(sender As Object, e As EventArgs) Handles PictureBox59.Click
+        d = d + 3
+        Label5.Text = d
+        Panel13.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Score labels start hidden, and clicking a team's side of the board reveals its score.
+    ''' PictureBox62 is the left side (Label1), 63 the top (Label4), 64 the right (Label3) and 65
+    ''' the bottom (Label5). Nothing in this form hides a score label again.
+    ''' </summary>
+    Private Sub PictureBox62_Click(sender As Object, e As EventArgs) Handles PictureBox62.Click
+        Label1.Visible = True
+    End Sub
+
+    Private Sub PictureBox63_Click(sender As Object, e As EventArgs) Handles PictureBox63.Click
+        Label4.Visible = True
+    End Sub
+
+    Private Sub PictureBox64_Click(sender As Object, e As EventArgs) Handles PictureBox64.Click
+        Label3.Visible = True
+    End Sub
+
+    Private Sub PictureBox65_Click(sender As Object, e As EventArgs) Handles PictureBox65.Click
+        Label5.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Hide, rather than Close, leaves this form and its score fields in memory. Form2 is reached
+    ''' through its default instance.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Hide()
+        Form2.Show()
+    End Sub
+End Class
