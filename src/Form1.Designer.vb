@@ -1161,9 +1161,9 @@ Partial Class Form1
         '
         'Button1
         '
-        Me.Button1.Location = New System.Drawing.Point(915, 53)
+        Me.Button1.Location = New System.Drawing.Point(1151, 12)
         Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(329, 278)
+        Me.Button1.Size = New System.Drawing.Size(187, 150)
         Me.Button1.TabIndex = 30
         Me.Button1.Text = "Button1"
         Me.Button1.UseVisualStyleBackColor = True
