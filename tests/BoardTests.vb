@@ -6,7 +6,8 @@ Imports Xunit
 Public Class BoardTests
     Implements IDisposable
 
-    Private ReadOnly board As New Hra.Form1
+    ''' <summary>Form1's default instance: the board that the start shows and that Form2 reaches.</summary>
+    Private ReadOnly board As Hra.Form1 = DefaultBoard()
 
     Public Sub New()
         board.Show()
@@ -18,6 +19,11 @@ Public Class BoardTests
         Next
         board.Dispose()
     End Sub
+
+    Private Shared Function DefaultBoard() As Hra.Form1
+        Dim forms = GetType(Hra.Form1).Assembly.GetType("Hra.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Return forms.GetType().GetProperty("Form1").GetValue(forms)
+    End Function
 
     Private Function Find(name As String) As Control
         Return board.Controls.Find(name, True).Single()
@@ -60,10 +66,13 @@ Public Class BoardTests
     End Sub
 
     <Fact>
-    Public Sub Button1HidesTheBoardAndShowsForm2()
+    Public Sub Button1HidesTheBoardAndShowsForm2AndClosingForm2ClosesTheBoard()
         Click(Find("Button1"))
         Assert.False(board.Visible)
-        Assert.True(Application.OpenForms.OfType(Of Hra.Form2)().Single().Visible)
+        Dim form2 = Application.OpenForms.OfType(Of Hra.Form2)().Single()
+        Assert.True(form2.Visible)
+        form2.Close()
+        Assert.True(board.IsDisposed)
     End Sub
 
     <Fact>
