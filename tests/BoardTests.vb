@@ -86,8 +86,8 @@ Public Class BoardTests
 
     ''' <summary>
     ''' Every tile opens a panel of its own, and on it each team's picture gives that team the tile's
-    ''' row value: top row 1, middle 2, bottom 3; top-left a (Label1), top-right b (Label3),
-    ''' bottom-right c (Label4), bottom-left d (Label5).
+    ''' row value: top row 1, middle 2, bottom 3; top-left blueScore (Label1), top-right yellowScore
+    ''' (Label3), bottom-right greenScore (Label4), bottom-left redScore (Label5).
     ''' </summary>
     <Fact>
     Public Sub EachTileGivesEachTeamItsRowValue()
